@@ -53,7 +53,7 @@ Public Class DocMgMt
         SQLConn.Close()
 
         SQLConn = Nothing
-        Return RptName(AuswertungName)
+        Return Me.RptName(AuswertungName)
 
     End Function
     ''' <summary>

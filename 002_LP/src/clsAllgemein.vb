@@ -1,6 +1,6 @@
 Public Class clsAllgemein
     Private OptionTableAdapter As New LPDataSetTableAdapters.OptionenTableAdapter
-    Private lpdataset As New LPDataSet
+    Private lpdataset As New LPDataSet With {.EnforceConstraints = False}
     Private ReportTableAdapter As New LPDataSetTableAdapters.ReportTableAdapter
 
     Public Function Get_Option(ByVal optionnr As Integer) As String

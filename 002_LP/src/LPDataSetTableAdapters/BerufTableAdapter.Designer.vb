@@ -237,7 +237,7 @@ Namespace LPDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Beruf] ([Berufnr], [Bezeichnung], [Beschreibung], [Aktiv], [Erstelle"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Beruf] ([Berufnr], [Bezeichnung], [Beschreibung], [Aktiv], [Erstell"& _ 
                 "t_am], [Mutiert_am], [Mutierer]) VALUES (@Berufnr, @Bezeichnung, @Beschreibung, "& _ 
                 "@Aktiv, @Erstellt_am, @Mutiert_am, @Mutierer)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text

@@ -2,7 +2,7 @@ Imports LP
 Imports C1.Win.C1TrueDBGrid
 Imports System.Windows.Forms
 
-Namespace Global.EVBERO.Utils
+Namespace Utils
 Public Class Tabellenspalte
     Public Property ColWith As Integer
         Get
