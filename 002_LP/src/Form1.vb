@@ -95,4 +95,8 @@ Public Class Form1
         F.MdiParent = Me
         F.Show()
     End Sub
+
+    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class

@@ -311,4 +311,14 @@ Public Class frmFirma
         Me.FirmaTableAdapter.Update(Me.LPDataSet.Firma)
         refresh_tree()
     End Sub
+
+    Private Sub TSBtnAnsprechpartnerDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSBtnAnsprechpartnerDelete.Click
+        ' Like a company, a contact is only deactivated; the contact of the current grid row is meant.
+        Ansprechpartnerrow = Me.LPDataSet.Ansprechpartner.FindByAnsprechpartnerNr(CLng(C1Ansprechpartner.Columns("AnsprechpartnerNr").Value))
+        Ansprechpartnerrow.Aktiv = False
+        Ansprechpartnerrow.Mutiert_am = Now
+        Ansprechpartnerrow.Mutierer = 1
+        Me.AnsprechpartnerTableAdapter.Update(Me.LPDataSet.Ansprechpartner)
+        Refresh_Ansprechpartner(CInt(Me.TreeView1.SelectedNode.Tag))
+    End Sub
 End Class

@@ -159,4 +159,8 @@ Public Class frmSchueler
         refresh_Tree()
     End Sub
 
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        Me.Close()
+    End Sub
+
 End Class

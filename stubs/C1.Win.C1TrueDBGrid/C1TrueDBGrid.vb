@@ -164,6 +164,7 @@ Namespace C1.Win.C1TrueDBGrid
             If table Is Nothing AndAlso TypeOf m_dataSource Is DataSet AndAlso m_dataMember <> "" Then
                 table = DirectCast(m_dataSource, DataSet).Tables(m_dataMember)
             End If
+            m_view.CurrentCell = Nothing
             m_view.DataSource = Nothing
             m_view.Columns.Clear()
             m_columns.Clear()
@@ -210,6 +211,7 @@ Namespace C1.Win.C1TrueDBGrid
                 column.GridColumn.Visible = False
                 shown.Add(column.GridColumn)
             Next
+            m_view.CurrentCell = Nothing
             m_view.Columns.Clear()
             m_view.Columns.AddRange(shown.ToArray())
         End Sub
@@ -237,11 +239,19 @@ Namespace C1.Win.C1TrueDBGrid
 
         ''' <summary>
         ''' Mono's DataGridView adds a second row to an empty list when the user enters its new row (the added
-        ''' row moves the position, which enters the new row again); the inner call is left out.
+        ''' row moves the position, which enters the new row again): the inner call is left out. It also keeps
+        ''' the current cell of a row that the filter or a new binding took away, and leaving that cell fails.
         ''' </summary>
         Private Class GridView
             Inherits DataGridView
             Private m_addingRow As Boolean
+
+            Protected Overrides Sub OnCellLeave(ByVal e As DataGridViewCellEventArgs)
+                Try
+                    MyBase.OnCellLeave(e)
+                Catch ex As ArgumentOutOfRangeException
+                End Try
+            End Sub
 
             Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
                 If m_addingRow Then Return

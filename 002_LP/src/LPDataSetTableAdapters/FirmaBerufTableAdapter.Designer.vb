@@ -637,7 +637,7 @@ Namespace LPDataSetTableAdapters
                 "ruf.Aktiv, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         FirmaBeruf.Erstellt_am, FirmaBeruf.Mutiert_am, FirmaBeruf.Mutierer, "& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "Firma.NameZ1 || Firma.NameZ2 || ', ' || Firma.PLZ + ' ' + Firma.Ort AS Firmenname, "& _ 
+                "Firma.NameZ1 || Firma.NameZ2 || ', ' || Firma.PLZ || ' ' || Firma.Ort AS Firmenname, "& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Beruf.Bezeichnung AS Beruf, FirmaBeruf.Anzahl, Zeite"& _ 
                 "n.Bezeichnung AS Zeit, Ansprechpartner.Name || ' ' || Ansprechpartner.vorname a"& _ 
@@ -650,7 +650,7 @@ Namespace LPDataSetTableAdapters
                 "                         Zeiten ON FirmaBeruf.ZeitNr = Zeiten.ZeitNr INNER JOIN"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Ansprechpartner ON FirmaBeruf.AnsprechpartnerNr = Ansprechpart"& _ 
-                "nerNr"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "ner.AnsprechpartnerNr"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE        (FirmaBeruf.FirmaNr = @firmanr)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY Beruf, Zeiten.Reihenfolge"
             Me._commandCollection(1).CommandType = System.Data.CommandType.Text
