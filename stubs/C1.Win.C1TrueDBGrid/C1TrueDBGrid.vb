@@ -142,7 +142,8 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal value As String)
                 m_dataMember = If(value, "")
-                Bind()
+                ' A DataTable is bound as it is; only a DataSet is read through its member.
+                If TypeOf m_dataSource Is DataSet Then Bind()
             End Set
         End Property
 
