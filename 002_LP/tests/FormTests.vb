@@ -22,10 +22,20 @@ Public Class DomainEditorTests
         Return DirectCast(grid.Controls(0), DataGridView)
     End Function
 
-    ''' <summary>What the user does: types a value into a cell of the grid's new row.</summary>
-    Friend Shared Sub TypeIntoNewRow(ByVal grid As DataGridView, ByVal field As String, ByVal value As Object)
-        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(field)
-        grid.CurrentRow.Cells(field).Value = value
+    ''' <summary>What the user does: clicks a cell of the grid's new row (the last row) and types a value into it.</summary>
+    Friend Shared Sub TypeIntoNewRow(ByVal grid As DataGridView, ByVal field As String, ByVal text As String)
+        grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(field)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>The rows of the table, without the grid's new row.</summary>
+    Friend Shared Function DataRows(ByVal grid As Control) As IEnumerable(Of DataGridViewRow)
+        Return View(grid).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not DirectCast(r.DataBoundItem, DataRowView).IsNew)
+    End Function
+
+    Friend Shared Sub PressKey(ByVal grid As DataGridView, ByVal key As Keys)
+        GetType(DataGridView).GetMethod("ProcessDataGridViewKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(key)})
     End Sub
 
     Friend Shared Function ShownColumns(ByVal grid As Control) As String()
@@ -41,7 +51,7 @@ Public Class DomainEditorTests
         Using editor = OpenEditor(New LPDataSetTableAdapters.KlasseTableAdapter, New LPDataSet.KlasseDataTable, "Klasse")
             Assert.Equal({"Klasse", "Klasse Nr.", "Schulhaus", "Aktiv", "Erstellt am"}, ShownColumns(editor.C1Daten))
             Assert.Equal(100, editor.C1Daten.Splits(0).DisplayColumns(0).Width)
-            Assert.Equal(2, View(editor.C1Daten).Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(2, DataRows(editor.C1Daten).Count())
         End Using
     End Sub
 
@@ -51,6 +61,7 @@ Public Class DomainEditorTests
         Using editor = OpenEditor(New LPDataSetTableAdapters.KlasseTableAdapter, table, "Klasse")
             Dim grid = View(editor.C1Daten)
             TypeIntoNewRow(grid, "Bezeichnung", "8d")
+            grid.CurrentCell = grid.Rows(0).Cells("Bezeichnung")
             Dim added = table.FindByKlasseNr(8)
             Assert.Equal("8d", added.Bezeichnung)
             Assert.True(added.Aktiv)
@@ -58,8 +69,9 @@ Public Class DomainEditorTests
             Assert.False(added.IsMutiert_amNull)
             Assert.Equal(1L, added.Mutierer)
 
-            grid.CurrentCell = grid.Rows(0).Cells("Bezeichnung")
-            grid.CurrentRow.Cells("Bezeichnung").Value = "3x"
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "3x"
+            PressKey(grid, Keys.Return)
             Dim edited = table.FindByKlasseNr(3)
             Assert.True(edited.IsErstellt_amNull)
             Assert.False(edited.IsMutiert_amNull)
@@ -68,12 +80,44 @@ Public Class DomainEditorTests
             Assert.Equal("3x", TestDb.Exec("SELECT Bezeichnung FROM Klasse WHERE KlasseNr = 3"))
             Assert.Equal("8d", TestDb.Exec("SELECT Bezeichnung FROM Klasse WHERE KlasseNr = 8"))
         End Using
+    End Sub
 
-        Dim zeiten As New LPDataSet.ZeitenDataTable
-        Using editor = OpenEditor(New LPDataSetTableAdapters.ZeitenTableAdapter, zeiten, "Zeiten")
+    <Fact>
+    Public Sub NewRowOfAnEmptyTable_GoesIntoTheTableWhenTheUserLeavesIt_AndIsSaved()
+        Dim table As New LPDataSet.BerufDataTable
+        Using editor = OpenEditor(New LPDataSetTableAdapters.BerufTableAdapter, table, "Beruf")
             Dim grid = View(editor.C1Daten)
-            TypeIntoNewRow(grid, "Bezeichnung", "Morgen")
-            Assert.NotNull(zeiten.FindByZeitNr(1))
+            TypeIntoNewRow(grid, "Bezeichnung", "Schreiner")
+            PressKey(grid, Keys.Tab)
+            Assert.Equal(0, table.Rows.Count)
+            Assert.Equal("Bezeichnung", grid.Columns(grid.CurrentCell.ColumnIndex - 1).Name)
+
+            PressKey(grid, Keys.Return)
+            Assert.Equal(1, table.Rows.Count)
+            Assert.Equal({"Schreiner", ""}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("Bezeichnung").FormattedValue))
+            Assert.Equal(1, grid.CurrentCell.RowIndex)
+
+            editor.TSBtnSave.PerformClick()
+        End Using
+        Assert.Equal(1L, TestDb.Exec("SELECT count(*) FROM Beruf WHERE Berufnr = 1 AND Bezeichnung = 'Schreiner' AND Aktiv = 1 AND Erstellt_am IS NOT NULL"))
+    End Sub
+
+    <Fact>
+    Public Sub AlsHackenColumn_ShowsACheckBox_AndAClickStoresTheColumnsType()
+        TestDb.Exec("INSERT INTO Zeiten (ZeitNr, Bezeichnung, Reihenfolge, Aktiv) VALUES (1, 'Morgen', 2, 1), (2, 'Abend', 0, 1)")
+        TestDb.Exec("UPDATE spalten SET alsHacken = 1 WHERE tabelle = 'Zeiten' AND tabellenspalte = 'Reihenfolge'")
+        Dim table As New LPDataSet.ZeitenDataTable
+        Using editor = OpenEditor(New LPDataSetTableAdapters.ZeitenTableAdapter, table, "Zeiten")
+            Dim grid = View(editor.C1Daten)
+            Assert.IsAssignableFrom(Of DataGridViewCheckBoxColumn)(grid.Columns("Reihenfolge"))
+            Assert.Equal({True, False}, DataRows(editor.C1Daten).Select(Function(r) r.Cells("Reihenfolge").FormattedValue))
+
+            grid.CurrentCell = grid.Rows(1).Cells("Reihenfolge")
+            grid.BeginEdit(False)
+            DirectCast(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+            DirectCast(grid.CurrentCell, IDataGridViewEditingCell).EditingCellValueChanged = True
+            grid.CurrentCell = grid.Rows(0).Cells("Bezeichnung")
+            Assert.Equal(1L, table.FindByZeitNr(2)("Reihenfolge"))
         End Using
     End Sub
 End Class
@@ -135,7 +179,7 @@ Public Class SchuelerTests
             Assert.True(nodes(0).NodeFont.Strikeout)
             Assert.Equal(1, nodes(0).ImageIndex)
             Assert.False(nodes(1).NodeFont IsNot Nothing AndAlso nodes(1).NodeFont.Strikeout)
-            Assert.Equal(2, DomainEditorTests.View(form.C1Beruf).Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(2, DomainEditorTests.DataRows(form.C1Beruf).Count())
         End Using
     End Sub
 

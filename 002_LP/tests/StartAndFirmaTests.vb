@@ -64,7 +64,7 @@ Public Class FirmaTests
 
             Choose(form, 1)
             Assert.Equal(("Zeta", "Weg 1", "8000", True), (form.txtNameZ1.Text, form.txtStrasse.Text, form.txtPlz.Text, form.cbaktiv.Checked))
-            Assert.Equal(1, DomainEditorTests.View(form.C1Ansprechpartner).Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(1, DomainEditorTests.DataRows(form.C1Ansprechpartner).Count())
         End Using
     End Sub
 
@@ -89,7 +89,7 @@ Public Class FirmaTests
             Assert.Equal(1L, TestDb.Exec("SELECT FirmaNr FROM Ansprechpartner WHERE AnsprechpartnerNr = 6"))
 
             Dim contacts = DomainEditorTests.View(form.C1Ansprechpartner)
-            Dim newRow = contacts.Rows.Cast(Of DataGridViewRow)().First(Function(r) Not r.IsNewRow AndAlso r.Cells("AnsprechpartnerNr").Value = 6)
+            Dim newRow = DomainEditorTests.DataRows(form.C1Ansprechpartner).First(Function(r) r.Cells("AnsprechpartnerNr").Value = 6)
             contacts.CurrentCell = newRow.Cells("Name")
             newRow.Cells("Name").Value = "Keller"
             form.TSBtnAnsprechpartnerSave.PerformClick()

@@ -68,23 +68,32 @@ Namespace C1.Win.C1TrueDBGrid
         Private m_dataSource As Object
         Private m_dataMember As String = ""
         Private m_inColUpdate As Boolean
+        Private m_allowAddNew As Boolean
+        Private m_pending As DataRowView
+        Private m_pendingEdited As Boolean
 
         Public Event AfterColUpdate(ByVal sender As Object, ByVal e As ColEventArgs)
 
         Public Sub New()
             m_view.Dock = DockStyle.Fill
             m_view.AutoGenerateColumns = False
+            ' The new row is the grid's own pending row (see AddPendingRow), not the DataGridView's.
+            m_view.AllowUserToAddRows = False
             Controls.Add(m_view)
             AddHandler m_view.CellValueChanged, AddressOf View_CellValueChanged
-            AddHandler m_view.DefaultValuesNeeded, AddressOf View_DefaultValuesNeeded
+            AddHandler m_view.DataError, AddressOf View_DataError
+            AddHandler m_view.RowPostPaint, AddressOf View_RowPostPaint
         End Sub
 
+        ''' <summary>Whether a new row stands below the last one.</summary>
         Public Property AllowAddNew As Boolean
             Get
-                Return m_view.AllowUserToAddRows
+                Return m_allowAddNew
             End Get
             Set(ByVal value As Boolean)
-                m_view.AllowUserToAddRows = value
+                m_allowAddNew = value
+                DropPendingRow()
+                AddPendingRow()
             End Set
         End Property
 
@@ -166,6 +175,7 @@ Namespace C1.Win.C1TrueDBGrid
                 table = DirectCast(m_dataSource, DataSet).Tables(m_dataMember)
             End If
             m_view.CurrentCell = Nothing
+            DropPendingRow()
             m_view.DataSource = Nothing
             m_view.Columns.Clear()
             m_columns.Clear()
@@ -182,7 +192,63 @@ Namespace C1.Win.C1TrueDBGrid
             ShowSplit()
             m_binding.DataSource = New DataView(table)
             m_view.DataSource = m_binding
+            AddPendingRow()
         End Sub
+
+        ''' <summary>
+        ''' The new row: a row of the DataView that is not yet in the table. It goes into the table when the user
+        ''' leaves it after editing it, and then a fresh one stands below it.
+        ''' </summary>
+        Friend Sub AddPendingRow()
+            Dim view As DataView = TryCast(m_binding.DataSource, DataView)
+            If Not m_allowAddNew OrElse view Is Nothing OrElse (m_pending IsNot Nothing AndAlso m_pending.IsNew) Then Return
+            m_pending = view.AddNew()
+            m_pendingEdited = False
+        End Sub
+
+        Private Sub DropPendingRow()
+            If m_pending IsNot Nothing AndAlso m_pending.IsNew Then m_pending.CancelEdit()
+            m_pending = Nothing
+        End Sub
+
+        ''' <summary>A new row that the user has not edited yet takes the columns' current defaults.</summary>
+        Friend Sub RenewPendingRow()
+            If m_pendingEdited Then Return
+            DropPendingRow()
+            AddPendingRow()
+        End Sub
+
+        Friend Function IsPending(ByVal rowIndex As Integer) As Boolean
+            Return m_pending IsNot Nothing AndAlso m_pending.IsNew AndAlso rowIndex >= 0 AndAlso rowIndex = m_binding.IndexOf(m_pending)
+        End Function
+
+        Friend ReadOnly Property PendingEdited As Boolean
+            Get
+                Return m_pendingEdited
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Called when the user leaves the new row: an edited one goes into the table, an untouched one is dropped
+        ''' (the caller adds it again). A row that the table refuses is reported, and the user stays on it.
+        ''' </summary>
+        Friend Function LeavePendingRow() As Boolean
+            If Not m_pendingEdited Then
+                DropPendingRow()
+                Return True
+            End If
+            Try
+                m_pending.EndEdit()
+            Catch ex As DataException
+                MessageBox.Show(ex.Message)
+                Return False
+            End Try
+            m_pending = Nothing
+            m_pendingEdited = False
+            ' The view reports the stored row as added once more; the grid reads its rows anew.
+            m_binding.ResetBindings(False)
+            Return True
+        End Function
 
         ''' <summary>Shows only the rows that match every column's FilterText.</summary>
         Friend Sub ApplyFilter()
@@ -195,7 +261,9 @@ Namespace C1.Win.C1TrueDBGrid
                     parts.Add("Convert([" & column.DataField & "], 'System.String') LIKE '%" & column.FilterText.Replace("'", "''") & "%'")
                 End If
             Next
+            DropPendingRow()
             m_binding.Filter = String.Join(" AND ", parts)
+            AddPendingRow()
         End Sub
 
         ''' <summary>Puts the split's display columns on screen in their order; a column outside the split is hidden.</summary>
@@ -226,26 +294,54 @@ Namespace C1.Win.C1TrueDBGrid
             m_inColUpdate = True
             Try
                 RaiseEvent AfterColUpdate(Me, New ColEventArgs(index, m_columns(index)))
-                m_binding.EndEdit()
+                ' A new row stays out of the table until the user leaves it; an edit of a stored row goes in at once.
+                If IsPending(e.RowIndex) Then
+                    m_pendingEdited = True
+                Else
+                    Try
+                        m_binding.EndEdit()
+                    Catch ex As DataException
+                        m_binding.CancelEdit()
+                        Throw
+                    End Try
+                End If
             Finally
                 m_inColUpdate = False
             End Try
         End Sub
 
-        Private Sub View_DefaultValuesNeeded(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs)
-            For Each column As C1DataColumn In m_columns
-                If column.DefaultValue IsNot Nothing Then e.Row.Cells(column.GridColumn.Index).Value = column.DefaultValue
-            Next
+        ''' <summary>A value that the column can't take, or a row edit that the table refuses: the user is told and stays in the cell.</summary>
+        Private Sub View_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
+            MessageBox.Show(e.Exception.Message)
+        End Sub
+
+        ''' <summary>Marks the new row with a star in its header.</summary>
+        Private Sub View_RowPostPaint(ByVal sender As Object, ByVal e As DataGridViewRowPostPaintEventArgs)
+            If m_view.RowHeadersVisible AndAlso IsPending(e.RowIndex) Then
+                e.Graphics.DrawString("*", m_view.Font, Brushes.Black, e.RowBounds.Left + 20, e.RowBounds.Top + 3)
+            End If
         End Sub
 
         ''' <summary>
-        ''' Mono's DataGridView adds a second row to an empty list when the user enters its new row (the added
-        ''' row moves the position, which enters the new row again): the inner call is left out. It also keeps
-        ''' the current cell of a row that the filter or a new binding took away, and leaving that cell fails.
+        ''' Mono's DataGridView keeps the current cell of a row that the filter or a new binding took away, and
+        ''' leaving that cell fails. Its EndEdit puts the whole current row into the table when a cell's value
+        ''' fails, and moving off a row does so too: so the cell's value is tried first, and the grid's new row
+        ''' is put into the table or dropped before the user leaves it.
         ''' </summary>
         Private Class GridView
             Inherits DataGridView
-            Private m_addingRow As Boolean
+            Private m_leaving As Boolean
+
+            Private ReadOnly Property Grid As C1TrueDBGrid
+                Get
+                    Return DirectCast(Parent, C1TrueDBGrid)
+                End Get
+            End Property
+
+            ''' <summary>Ends the cell's edit; a value its column can't take is reported (DataError) and the cell stays in edit.</summary>
+            Private Function EndCellEdit() As Boolean
+                Return Not IsCurrentCellInEditMode OrElse (CommitEdit(DataGridViewDataErrorContexts.Commit) AndAlso EndEdit())
+            End Function
 
             Protected Overrides Sub OnCellLeave(ByVal e As DataGridViewCellEventArgs)
                 Try
@@ -254,15 +350,54 @@ Namespace C1.Win.C1TrueDBGrid
                 End Try
             End Sub
 
-            Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
-                If m_addingRow Then Return
-                m_addingRow = True
-                Try
-                    MyBase.OnUserAddedRow(e)
-                Finally
-                    m_addingRow = False
-                End Try
+            Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+                If EndCellEdit() Then MyBase.OnMouseDown(e)
             End Sub
+
+            Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+                If Not EndCellEdit() Then CancelEdit()
+                MyBase.OnLeave(e)
+            End Sub
+
+            Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+                If m_leaving OrElse CurrentCell Is Nothing Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+                If Not EndCellEdit() Then Return False
+                If rowIndex = CurrentCell.RowIndex OrElse Not Grid.IsPending(CurrentCell.RowIndex) Then
+                    Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+                End If
+                m_leaving = True
+                Try
+                    Return Grid.LeavePendingRow() AndAlso MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+                Finally
+                    Grid.AddPendingRow()
+                    m_leaving = False
+                End Try
+            End Function
+
+            ''' <summary>
+            ''' Enter, Down, and Tab from the last shown column leave the row downward: an edited new row goes into
+            ''' the table first, so that a fresh new row stands below it. Tab goes on to the next row's first shown
+            ''' cell, which Mono's DataGridView misses when the columns after the cell are hidden.
+            ''' </summary>
+            Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+                If CurrentCell Is Nothing OrElse Not (e.KeyData = Keys.Return OrElse e.KeyData = Keys.Down OrElse e.KeyData = Keys.Tab) Then
+                    Return MyBase.ProcessDataGridViewKey(e)
+                End If
+                If Not EndCellEdit() Then Return True
+                Dim row As Integer = CurrentCell.RowIndex
+                Dim shown = Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible)
+                Dim tabOut As Boolean = e.KeyData = Keys.Tab AndAlso Not shown.Any(Function(c) c.Index > CurrentCell.ColumnIndex)
+                If e.KeyData = Keys.Tab AndAlso Not tabOut Then Return MyBase.ProcessDataGridViewKey(e)
+                Dim column As Integer = If(tabOut, shown.First().Index, CurrentCell.ColumnIndex)
+                If Grid.IsPending(row) AndAlso Grid.PendingEdited Then
+                    If Not Grid.LeavePendingRow() Then Return True
+                    Grid.AddPendingRow()
+                ElseIf Not tabOut Then
+                    Return MyBase.ProcessDataGridViewKey(e)
+                End If
+                If row + 1 < RowCount Then CurrentCell = Rows(row + 1).Cells(column)
+                Return True
+            End Function
         End Class
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -4,8 +4,36 @@ Imports System.Collections
 Namespace C1.Win.C1TrueDBGrid
 
     Public Class ValueItems
+        Private ReadOnly m_grid As C1TrueDBGrid
+        Private m_presentation As PresentationEnum
+
+        Friend Sub New(ByVal grid As C1TrueDBGrid)
+            m_grid = grid
+        End Sub
+
+        ''' <summary>CheckBox shows the column's values as check boxes.</summary>
         Public Property Presentation As PresentationEnum
+            Get
+                Return m_presentation
+            End Get
+            Set(ByVal value As PresentationEnum)
+                m_presentation = value
+                m_grid.ShowSplit()
+            End Set
+        End Property
+
         Public Property DefaultItem As Object
+    End Class
+
+    ''' <summary>A check box for a column of any type: ticked for True or a non-zero number. A click stores True or False, which the grid converts to the column's own type.</summary>
+    Friend Class CheckBoxCell
+        Inherits DataGridViewCheckBoxCell
+
+        Protected Overrides Function GetValue(ByVal rowIndex As Integer) As Object
+            Dim value As Object = MyBase.GetValue(rowIndex)
+            If value Is Nothing OrElse TypeOf value Is Boolean OrElse value Is DBNull.Value Then Return value
+            Return Convert.ToDecimal(value) <> 0
+        End Function
     End Class
 
     ''' <summary>A column of the bound DataTable and the grid column that shows it.</summary>
@@ -18,6 +46,7 @@ Namespace C1.Win.C1TrueDBGrid
         Friend Sub New(ByVal grid As C1TrueDBGrid, ByVal dataColumn As DataColumn)
             m_grid = grid
             m_dataColumn = dataColumn
+            ValueItems = New ValueItems(grid)
             GridColumn = NewGridColumn()
             GridColumn.Name = dataColumn.ColumnName
             GridColumn.DataPropertyName = dataColumn.ColumnName
@@ -25,7 +54,9 @@ Namespace C1.Win.C1TrueDBGrid
         End Sub
 
         Private Function NewGridColumn() As DataGridViewColumn
-            If m_dataColumn.DataType Is GetType(Boolean) Then Return New DataGridViewCheckBoxColumn
+            If m_dataColumn.DataType Is GetType(Boolean) OrElse ValueItems.Presentation = PresentationEnum.CheckBox Then
+                Return New DataGridViewCheckBoxColumn With {.CellTemplate = New CheckBoxCell}
+            End If
             Return New DataGridViewTextBoxColumn
         End Function
 
@@ -96,10 +127,11 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal value As Object)
                 m_dataColumn.DefaultValue = If(value, DBNull.Value)
+                m_grid.RenewPendingRow()
             End Set
         End Property
 
-        Public ReadOnly Property ValueItems As New ValueItems
+        Public ReadOnly Property ValueItems As ValueItems
 
         ''' <summary>A non-empty filter shows only the rows whose value matches it.</summary>
         Public Property FilterText As String
