@@ -26,8 +26,14 @@ Public Class frmReportview
         SQLAdapter.Fill(myds, "Daten")
         SQLConnection.Close()
 
+        ' Get_RptDatei gives "" when the report row holds no stored file.
+        Dim datei As String = dms.Get_RptDatei(Reportnr)
+        If datei = "" Then
+            MsgBox("Zu diesem Report ist keine Datei gespeichert.", MsgBoxStyle.Exclamation)
+            Return
+        End If
         oReport = New FastReport.Report()
-        oReport.Load(dms.Get_RptDatei(Reportnr))
+        oReport.Load(datei)
         oReport.RegisterData(myds)
         oReport.GetDataSource("Daten").Enabled = True
         oReport.Show()

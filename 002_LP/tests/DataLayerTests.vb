@@ -35,6 +35,13 @@ Public Class DataLayerTests
         reread(0).Aktiv = False
         Assert.Equal(1, adapter.Update(reread))
         Assert.Equal("Nachmittag", TestDb.Exec("SELECT Bezeichnung FROM Zeiten WHERE ZeitNr = 1"))
+
+        Dim optionen As New LPDataSetTableAdapters.OptionenTableAdapter
+        Dim options As New LPDataSet.OptionenDataTable
+        optionen.Fill(options)
+        options(0).Bezeichnung = "Berichtsordner"
+        Assert.Equal(1, optionen.Update(options))
+        Assert.Equal("Berichtsordner", TestDb.Exec("SELECT Bezeichnung FROM Optionen WHERE Optionnr = 1"))
     End Sub
 
     <Fact>

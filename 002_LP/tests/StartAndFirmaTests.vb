@@ -120,6 +120,16 @@ Public Class FirmaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DateiMenu_HoldsSchliessenBeforeBeenden_AndSchliessenClosesTheWindow()
+        Using form As New frmFirma
+            form.Show()
+            Assert.Equal({"&Schliessen", "&Beenden"}, form.ToolStripMenuItem1.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+            form.ToolStripMenuItem1.DropDownItems(0).PerformClick()
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
     ''' <summary>Runs a click that opens a modal window, reads that window, then closes it.</summary>
     Friend Shared Function ReadModalWindow(ByVal click As Action, ByVal read As Func(Of Form, Object)) As Object
         Dim result As Object = Nothing
@@ -166,5 +176,18 @@ Public Class FirmaTests
         Dim grid = DirectCast(shown.Controls.OfType(Of TabControl)().Single().TabPages(0).Controls(0), DataGridView)
         Assert.Equal(2, grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
         shown.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Reportview_DoubleClickOnAReportWithoutStoredFile_SaysSo_AndShowsNoReport()
+        TestDb.Exec("INSERT INTO Report (ReportNr, Bezeichnung, Aktiv, SQL_Statement) VALUES (1, 'Leer', 1, 'SELECT NameZ1 FROM Firma')")
+        Using view As New frmReportview
+            view.Show()
+            view.lbReports.SelectedIndex = 0
+            Dim shown = ReadModalWindow(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(view.lbReports, {EventArgs.Empty}),
+                                        Function(w) w.GetType().Name)
+            Assert.Equal("MessageBoxForm", shown)
+        End Using
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) f.Text.StartsWith("Report "))
     End Sub
 End Class
