@@ -19,6 +19,12 @@ Public Class frmReportview
         Dim myds As New DataSet
         Dim oReport As FastReport.Report
         Dim Reportnr As Integer = CInt(lbReports.SelectedValue)
+        ' Get_RptDatei gives "" when the report row holds no stored file.
+        Dim datei As String = dms.Get_RptDatei(Reportnr)
+        If datei = "" Then
+            MsgBox("Zu diesem Report ist keine Datei gespeichert.", MsgBoxStyle.Exclamation)
+            Return
+        End If
         Dim SQLConnection As New System.Data.SQLite.SQLiteConnection
         SQLConnection.ConnectionString = My.Settings.LPConnectionString + ";"
         SQLConnection.Open()
@@ -26,12 +32,6 @@ Public Class frmReportview
         SQLAdapter.Fill(myds, "Daten")
         SQLConnection.Close()
 
-        ' Get_RptDatei gives "" when the report row holds no stored file.
-        Dim datei As String = dms.Get_RptDatei(Reportnr)
-        If datei = "" Then
-            MsgBox("Zu diesem Report ist keine Datei gespeichert.", MsgBoxStyle.Exclamation)
-            Return
-        End If
         oReport = New FastReport.Report()
         oReport.Load(datei)
         oReport.RegisterData(myds)

@@ -180,7 +180,7 @@ Public Class FirmaTests
 
     <Fact>
     Public Sub Reportview_DoubleClickOnAReportWithoutStoredFile_SaysSo_AndShowsNoReport()
-        TestDb.Exec("INSERT INTO Report (ReportNr, Bezeichnung, Aktiv, SQL_Statement) VALUES (1, 'Leer', 1, 'SELECT NameZ1 FROM Firma')")
+        TestDb.Exec("INSERT INTO Report (ReportNr, Bezeichnung, Aktiv) VALUES (1, 'Leer', 1)")
         Using view As New frmReportview
             view.Show()
             view.lbReports.SelectedIndex = 0
