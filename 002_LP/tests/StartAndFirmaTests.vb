@@ -121,6 +121,25 @@ Public Class FirmaTests
     End Sub
 
     <Fact>
+    Public Sub OfferedProfessions_ScrolledToTheRight_ShowTheNextCompanyFromTheFirstShownColumn()
+        Using form As New frmFirma
+            form.Show()
+            Choose(form, 1)
+            form.tbCtrlFirma.SelectedTab = form.TabPage2
+            Dim grid = DomainEditorTests.View(form.c1FirmenBerufe)
+            grid.Refresh()
+            Dim scrollBar = grid.Controls.OfType(Of HScrollBar)().Single()
+            scrollBar.Value = scrollBar.Maximum - scrollBar.LargeChange
+            GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(scrollBar, {New ScrollEventArgs(ScrollEventType.ThumbPosition, scrollBar.Value)})
+
+            Choose(form, 2)
+            grid.Refresh()
+            Assert.Empty(DomainEditorTests.DataRows(form.c1FirmenBerufe))
+            Assert.True(grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Displayed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DateiMenu_HoldsSchliessenBeforeBeenden_AndSchliessenClosesTheWindow()
         Using form As New frmFirma
             form.Show()

@@ -177,7 +177,7 @@ Namespace C1.Win.C1TrueDBGrid
             m_view.CurrentCell = Nothing
             DropPendingRow()
             m_view.DataSource = Nothing
-            m_view.Columns.Clear()
+            m_view.ClearColumns()
             m_columns.Clear()
             m_split.DisplayColumns.Clear()
             If table Is Nothing Then
@@ -281,7 +281,7 @@ Namespace C1.Win.C1TrueDBGrid
                 shown.Add(column.GridColumn)
             Next
             m_view.CurrentCell = Nothing
-            m_view.Columns.Clear()
+            m_view.ClearColumns()
             m_view.Columns.AddRange(shown.ToArray())
         End Sub
 
@@ -342,6 +342,16 @@ Namespace C1.Win.C1TrueDBGrid
             Private Function EndCellEdit() As Boolean
                 Return Not IsCurrentCellInEditMode OrElse (CommitEdit(DataGridViewDataErrorContexts.Commit) AndAlso EndEdit())
             End Function
+
+            ''' <summary>
+            ''' Mono's DataGridView keeps its first shown column when its columns are replaced, and then paints past
+            ''' their end: so it goes back to its first column (its own scroll handler runs on resize) before they go.
+            ''' </summary>
+            Friend Sub ClearColumns()
+                HorizontalScrollBar.Value = 0
+                OnResize(EventArgs.Empty)
+                Columns.Clear()
+            End Sub
 
             Protected Overrides Sub OnCellLeave(ByVal e As DataGridViewCellEventArgs)
                 Try
