@@ -16,7 +16,7 @@ Public Class DocMgMt
         ' The command builder supplies the UPDATE that adapter.Update needs later.
         Dim cb As New SQLiteCommandBuilder(adapter)
         Dim ds As New DataSet
-        Dim fs As New IO.FileStream(rptName, IO.FileMode.OpenOrCreate, _
+        Dim fs As New IO.FileStream(rptName, IO.FileMode.Open, _
                                     IO.FileAccess.Read)
         ' The upper bound is fs.Length, so a 100-byte file gives a 101-byte array; Get_RptDatei
         ' writes UBound bytes back, which restores the original 100.
@@ -33,6 +33,7 @@ Public Class DocMgMt
 
 
                 MsgBox("Datei kann nicht gespeichert werden.", MsgBoxStyle.Critical)
+                SQLConn.Close()
                 Exit Function
             End If
             'Add details of RptFile to the DataSet
@@ -43,7 +44,8 @@ Public Class DocMgMt
             adapter.Update(ds, "RptFile")
         Catch ex As Exception
             MsgBox(ex.Message)
-            Return False
+            SQLConn.Close()
+            Return ""
 
         End Try
         fs = Nothing
@@ -94,12 +96,16 @@ Public Class DocMgMt
             Dim FileStream As New IO.FileStream(filename, _
                                     IO.FileMode.Create, IO.FileAccess.Write)
 
-            FileStream.Write(FileData, 0, CInt(UpperBound))
-            FileStream.Close()
+            Try
+                FileStream.Write(FileData, 0, CInt(UpperBound))
+            Finally
+                FileStream.Close()
+            End Try
             FileStream = Nothing
         Catch ex As Exception
 
             ' Any failure, including a missing Report row, returns an empty name.
+            SQLConn.Close()
             Return ""
         End Try
         cb = Nothing
