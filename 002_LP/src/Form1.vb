@@ -19,7 +19,7 @@ Public Class Form1
         ' hold separate in-memory copies.
         Dim F As New FrmDomainEditor(adapter, Tabelle, "Klasse")
 
-
+        F.MdiParent = Me
         F.Show()
     End Sub
 

@@ -27,7 +27,7 @@ Public Class StartTests
 
         main.KlasseToolStripMenuItem.PerformClick()
         Dim klasse = Application.OpenForms.OfType(Of FrmDomainEditor)().Single(Function(f) f.Text = "Klasse")
-        Assert.Null(klasse.MdiParent)
+        Assert.Same(main, klasse.MdiParent)
         klasse.Close()
 
         main.BeendenToolStripMenuItem.PerformClick()
