@@ -20,15 +20,19 @@ Public Class FrmDomainEditor
 
 
     ''' <summary>
-    ''' Any error here, including a failed Update, lands in the empty Catch. Closing is never
-    ''' cancelled.
+    ''' A failed Update is reported and cancels closing; any other error lands in the empty Catch.
     ''' </summary>
     Private Sub FrmDomainEditor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             dt = Datatable.GetChanges()
             If dt.Rows.Count > 0 Then
                 If MsgBox("Daten wurden geändert. Wollen Sie Änderungen speichern?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, Long)) = MsgBoxResult.Yes Then
-                    DataAdapter.Update(Datatable)
+                    Try
+                        DataAdapter.Update(Datatable)
+                    Catch exUpd As Exception
+                        MsgBox(exUpd.Message, MsgBoxStyle.Critical)
+                        e.Cancel = True
+                    End Try
                 End If
             End If
         Catch ex As Exception
@@ -110,7 +114,7 @@ Public Class FrmDomainEditor
     Private Sub DatenbankReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatenbankReportToolStripMenuItem.Click
         Dim dms As DocMgMt
         SaveFileDialog1.Filter = "Report-Dateien|*.frx|Alle Dateien|*.*"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Return
         If SaveFileDialog1.FileName <> "" Then
             dms = New DocMgMt
             dms.Get_RptDatei(C1Daten.Columns("ReportNr").Value, SaveFileDialog1.FileName)
