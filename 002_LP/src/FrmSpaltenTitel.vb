@@ -53,23 +53,27 @@ Public Class FrmSpaltenTitel
         Dim spaltentabAdapter As LPDataSetTableAdapters.spaltenTableAdapter
 
         '++++++++ laden der spaltennamen +++++++++++
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
         conn = New SQLiteConnection()
         conn.ConnectionString = Datenbank + ";"
         conn.Open()
         da = New SQLiteDataAdapter("", conn)
         cmd = New SQLiteCommand
         cmd.Connection = conn
+        Try
 
-        'Laden des Datasets
-        cmd.CommandType = CommandType.Text
-        ' Embedded double quotes in the table name are doubled so the whole name stays inside one
-        ' quoted SQLite identifier.
-        cmd.CommandText = "Select * from """ + Replace(CStr(ListBox1.SelectedItem), """", """""") + """"
-        da.SelectCommand = cmd
-        da.Fill(ds, "Daten")
+            'Laden des Datasets
+            cmd.CommandType = CommandType.Text
+            ' Embedded double quotes in the table name are doubled so the whole name stays inside one
+            ' quoted SQLite identifier.
+            cmd.CommandText = "Select * from """ + Replace(CStr(ListBox1.SelectedItem), """", """""") + """"
+            da.SelectCommand = cmd
+            da.Fill(ds, "Daten")
 
-        cmd.Dispose()
-        conn.Close()
+        Finally
+            cmd.Dispose()
+            conn.Close()
+        End Try
 
         'wir laden den datentabellennamen 
         ' Now we check all columns of the Dataset

@@ -135,6 +135,7 @@ Public Class SpaltenTitelAndReportTests
             form.Show()
             Assert.Contains("Zeiten", form.ListBox1.Items.Cast(Of String)())
             Assert.Equal(15, form.ListBox1.Items.Count)
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form.ListBox1, {EventArgs.Empty})
 
             form.ListBox1.SelectedItem = "Zeiten"
             GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form.ListBox1, {EventArgs.Empty})
