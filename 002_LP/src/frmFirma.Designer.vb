@@ -567,7 +567,7 @@ Partial Class frmFirma
         'lbAnzahl
         '
         Me.lbAnzahl.FormattingEnabled = True
-        Me.lbAnzahl.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "16"})
+        Me.lbAnzahl.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16"})
         Me.lbAnzahl.Location = New System.Drawing.Point(326, 32)
         Me.lbAnzahl.Name = "lbAnzahl"
         Me.lbAnzahl.Size = New System.Drawing.Size(84, 95)
