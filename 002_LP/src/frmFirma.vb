@@ -13,8 +13,13 @@ Public Class frmFirma
     Dim FirmaBerufRow As LPDataSet.FirmaBerufRow
     Dim dbkey As New clsdbkey
     Dim MySpalten As New Utils.Tabellenspalte
+    Dim StrikeFont As System.Drawing.Font
     Private Sub frmFirma_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         refresh_tree()
+    End Sub
+    Private Sub frmFirma_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If StrikeFont IsNot Nothing Then StrikeFont.Dispose()
+        StrikeFont = Nothing
     End Sub
     Private Sub refresh_tree()
         Me.FirmaTableAdapter.FillByName(Me.LPDataSet.Firma)
@@ -31,7 +36,8 @@ Public Class frmFirma
                 ' Inactive companies are shown struck through. If Aktiv cannot be read, the node
                 ' keeps the normal font.
                 If MyRow("Aktiv") = False Then
-                    myfont = New System.Drawing.Font(Me.TreeView1.Font.FontFamily, Me.TreeView1.Font.Size, FontStyle.Strikeout)
+                    If StrikeFont Is Nothing Then StrikeFont = New System.Drawing.Font(Me.TreeView1.Font.FontFamily, Me.TreeView1.Font.Size, FontStyle.Strikeout)
+                    myfont = StrikeFont
                     MyNode.NodeFont = myfont
                 End If
             Catch ex As Exception
@@ -85,6 +91,7 @@ Public Class frmFirma
     End Sub
 
     Private Sub TSBtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBtnSave.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         Me.firmarow = Me.LPDataSet.Firma.FindByFirmaNr(CLng(TreeView1.SelectedNode.Tag))
         firmarow.NameZ1 = Me.txtNameZ1.Text
         firmarow.NameZ2 = Me.txtNameZ2.Text
@@ -133,6 +140,7 @@ Public Class frmFirma
     End Sub
 
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBtnAnsprechpartnerNeu.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         'Neuen Datensatz in der LPDataset hinzufügen
         Ansprechpartnerrow = Me.LPDataSet.Ansprechpartner.NewRow
 
@@ -167,8 +175,10 @@ Public Class frmFirma
         Select Case strkey
             Case "Berufe"
                 Refresh_Berufe()
-                Refresh_Firmenberufe()
-                Refresh_LB_Ansprechpartner()
+                If TreeView1.SelectedNode IsNot Nothing Then
+                    Refresh_Firmenberufe()
+                    Refresh_LB_Ansprechpartner()
+                End If
                 Refresh_LB_Zeit()
         End Select
 
@@ -212,6 +222,7 @@ Public Class frmFirma
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         FirmaBerufRow = Me.LPDataSet.FirmaBeruf.NewFirmaBerufRow
         FirmaBerufRow.FirmaBerufNr = dbkey.Get_NewKey("FirmaBeruf")
         FirmaBerufRow.FirmaNr = CLng(TreeView1.SelectedNode.Tag)
@@ -302,6 +313,7 @@ Public Class frmFirma
     End Sub
 
     Private Sub TSBtnDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSBtnDelete.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         ' Deactivating only clears Aktiv and stamps the change. The row stays in the database and
         ' in the tree.
         Me.firmarow = Me.LPDataSet.Firma.FindByFirmaNr(CLng(TreeView1.SelectedNode.Tag))
@@ -313,6 +325,7 @@ Public Class frmFirma
     End Sub
 
     Private Sub TSBtnAnsprechpartnerDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSBtnAnsprechpartnerDelete.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         ' Like a company, a contact is only deactivated; the contact of the current grid row is meant.
         Ansprechpartnerrow = Me.LPDataSet.Ansprechpartner.FindByAnsprechpartnerNr(CLng(C1Ansprechpartner.Columns("AnsprechpartnerNr").Value))
         Ansprechpartnerrow.Aktiv = False

@@ -79,6 +79,7 @@ Public Class FirmaTests
             form.txtNameZ1.Text = "Neu AG"
             form.TSBtnSave.PerformClick()
             Assert.Equal("Neu AG", TestDb.Exec("SELECT NameZ1 FROM Firma WHERE FirmaNr = 6"))
+            form.TSBtnSave.PerformClick()
 
             Choose(form, 6)
             form.TSBtnDelete.PerformClick()
@@ -105,6 +106,8 @@ Public Class FirmaTests
     Public Sub BerufeTab_ListsActiveContactsAndTimes_AndEinfuegenAddsAnOfferedProfession()
         Using form As New frmFirma
             form.Show()
+            form.tbCtrlFirma.SelectedTab = form.TabPage2
+            form.tbCtrlFirma.SelectedTab = form.TabPage1
             Choose(form, 1)
             form.tbCtrlFirma.SelectedTab = form.TabPage2
             Assert.Equal({"Meier Eva"}, form.lbAnsprechpartner.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("Fullname"))))
