@@ -8,6 +8,7 @@ Public Class frmSchueler
     Dim SchuelerBerufRow As LPDataSet.SchuelerBerufRow
     Dim dbkey As New clsdbkey
     Dim MySpalten As New Utils.Tabellenspalte
+    Dim StrikeFont As System.Drawing.Font
 
     Private Sub frmSchueler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         refresh_Tree()
@@ -36,8 +37,8 @@ Public Class frmSchueler
             ' Inactive students are also struck through, so they stand out even if the images look
             ' alike.
             If Rows("Aktiv") = False Then
-                Dim f As New System.Drawing.Font(TreeView1.Font.FontFamily, TreeView1.Font.Size, System.Drawing.FontStyle.Strikeout)
-                NewChildNode.NodeFont = f
+                If StrikeFont Is Nothing Then StrikeFont = New System.Drawing.Font(TreeView1.Font.FontFamily, TreeView1.Font.Size, System.Drawing.FontStyle.Strikeout)
+                NewChildNode.NodeFont = StrikeFont
             End If
             TreeView1.Nodes.Add(NewChildNode)
         Next
@@ -110,6 +111,7 @@ Public Class frmSchueler
     End Sub
 
     Private Sub TSBtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBtnSave.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         Schuelerrow = lpdataset.Schueler.FindBySchuelerNr(TreeView1.SelectedNode.Tag)
         Schuelerrow.Name = txtName.Text
         Schuelerrow.Vorname = txtVorname.Text
@@ -125,6 +127,7 @@ Public Class frmSchueler
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         SchuelerBerufRow = lpdataset.SchuelerBeruf.NewRow
         SchuelerBerufRow.SchuelerBerufNr = dbkey.Get_NewKey("SchuelerBeruf")
         SchuelerBerufRow.SchuelerNr = TreeView1.SelectedNode.Tag
@@ -151,6 +154,7 @@ Public Class frmSchueler
     ''' Deactivates only: the row stays and reappears struck through.
     ''' </summary>
     Private Sub TSBtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBtnDelete.Click
+        If TreeView1.SelectedNode Is Nothing Then Exit Sub
         Schuelerrow = lpdataset.Schueler.FindBySchuelerNr(TreeView1.SelectedNode.Tag)
         Schuelerrow.Aktiv = False
         Schuelerrow.Mutiert_am = Now

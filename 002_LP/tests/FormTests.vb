@@ -197,6 +197,7 @@ Public Class SchuelerTests
             form.TSBtnSave.PerformClick()
             Assert.Equal("Neumann", TestDb.Exec("SELECT Name FROM Schueler WHERE SchuelerNr = 3"))
             Assert.Equal(2L, TestDb.Exec("SELECT KlasseNr FROM Schueler WHERE SchuelerNr = 3"))
+            form.TSBtnSave.PerformClick()
 
             form.TreeView1.SelectedNode = form.TreeView1.Nodes.Cast(Of TreeNode)().First(Function(n) CInt(n.Tag) = 3)
             Dim berufe = DomainEditorTests.View(form.C1Beruf)
