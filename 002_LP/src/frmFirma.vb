@@ -28,7 +28,6 @@ Public Class frmFirma
         Dim MyRow As DataRow
         Dim MyNode As TreeNode
         For Each MyRow In Me.LPDataSet.Firma.Rows
-            Dim myfont As Object
             MyNode = New TreeNode
             MyNode.Text = MyRow("NameZ1") + " " + MyRow("NameZ2") + ", " + MyRow("Ort")
             MyNode.Tag = MyRow("FirmaNr")
@@ -37,8 +36,7 @@ Public Class frmFirma
                 ' keeps the normal font.
                 If MyRow("Aktiv") = False Then
                     If StrikeFont Is Nothing Then StrikeFont = New System.Drawing.Font(Me.TreeView1.Font.FontFamily, Me.TreeView1.Font.Size, FontStyle.Strikeout)
-                    myfont = StrikeFont
-                    MyNode.NodeFont = myfont
+                    MyNode.NodeFont = StrikeFont
                 End If
             Catch ex As Exception
 
@@ -139,7 +137,7 @@ Public Class frmFirma
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBtnAnsprechpartnerNeu.Click
+    Private Sub TSBtnAnsprechpartnerNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBtnAnsprechpartnerNeu.Click
         If TreeView1.SelectedNode Is Nothing Then Exit Sub
         'Neuen Datensatz in der LPDataset hinzufügen
         Ansprechpartnerrow = Me.LPDataSet.Ansprechpartner.NewRow
@@ -251,8 +249,6 @@ Public Class frmFirma
     ''' back on the next leave.
     ''' </summary>
     Private Sub Check_Changes_Firmenberufe()
-        Dim dtchanges As New DataTable
-        dtchanges = Me.c1FirmenBerufe.DataSource
         Dim intresult As Integer
         If Me.LPDataSet.FirmaBeruf.DataSet.HasChanges Then
 
