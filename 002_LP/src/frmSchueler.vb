@@ -91,7 +91,7 @@ Public Class frmSchueler
     ''' The class list is reloaded on every selection, and any error is shown as a message instead
     ''' of being thrown.
     ''' </summary>
-    Private Sub refresh_details(ByVal Firmanr As Integer)
+    Private Sub refresh_details(ByVal Schuelernr As Integer)
         Try
             ComboBox1.DataSource = Nothing
             KlasseTableAdapter.Fill(lpdataset.Klasse)
