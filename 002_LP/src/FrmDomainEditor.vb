@@ -26,7 +26,7 @@ Public Class FrmDomainEditor
         Try
             dt = Datatable.GetChanges()
             If dt.Rows.Count > 0 Then
-                If MsgBox("Daten wurden geändert. Wollen Sie Änderungen speichern?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, Long)) = MsgBoxResult.Yes Then
+                If MsgBox("Daten wurden geändert. Wollen Sie Änderungen speichern?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                     Try
                         DataAdapter.Update(Datatable)
                     Catch exUpd As Exception
