@@ -29,7 +29,7 @@ Partial Class Form1
         Me.SchülerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExtrasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StammdatenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.KeytabelleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BerufeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KlasseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ZeittabelleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SystemAdministrationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -84,16 +84,16 @@ Partial Class Form1
         '
         'StammdatenToolStripMenuItem
         '
-        Me.StammdatenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KeytabelleToolStripMenuItem, Me.KlasseToolStripMenuItem, Me.ZeittabelleToolStripMenuItem})
+        Me.StammdatenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BerufeToolStripMenuItem, Me.KlasseToolStripMenuItem, Me.ZeittabelleToolStripMenuItem})
         Me.StammdatenToolStripMenuItem.Name = "StammdatenToolStripMenuItem"
         Me.StammdatenToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
         Me.StammdatenToolStripMenuItem.Text = "&Stammdaten"
         '
-        'KeytabelleToolStripMenuItem
+        'BerufeToolStripMenuItem
         '
-        Me.KeytabelleToolStripMenuItem.Name = "KeytabelleToolStripMenuItem"
-        Me.KeytabelleToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.KeytabelleToolStripMenuItem.Text = "&Berufe"
+        Me.BerufeToolStripMenuItem.Name = "BerufeToolStripMenuItem"
+        Me.BerufeToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.BerufeToolStripMenuItem.Text = "&Berufe"
         '
         'KlasseToolStripMenuItem
         '
@@ -169,7 +169,7 @@ Partial Class Form1
     Friend WithEvents KlasseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZeittabelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SchülerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents KeytabelleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BerufeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SystemAdministrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KeyTabelleToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpaltenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

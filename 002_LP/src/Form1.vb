@@ -66,11 +66,7 @@ Public Class Form1
     End Sub
 
 
-    ''' <summary>
-    ''' This item shows the text Berufe and opens the Beruf table; KeyTabelleToolStripMenuItem2 is
-    ''' the one for key_tabelle.
-    ''' </summary>
-    Private Sub KeytabelleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeytabelleToolStripMenuItem.Click
+    Private Sub BerufeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BerufeToolStripMenuItem.Click
         Dim adapter As New LPDataSetTableAdapters.BerufTableAdapter
         Dim Tabelle As New LPDataSet.BerufDataTable
         Dim F As New FrmDomainEditor(adapter, Tabelle, "Beruf")

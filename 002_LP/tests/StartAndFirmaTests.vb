@@ -17,7 +17,7 @@ Public Class StartTests
         main.Show()
         Assert.Equal({"&Datei", "&Firmen", "Schüler", "&Extras"}, main.MenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
 
-        For Each item In {main.FirmenToolStripMenuItem, main.SchülerToolStripMenuItem, main.KeytabelleToolStripMenuItem,
+        For Each item In {main.FirmenToolStripMenuItem, main.SchülerToolStripMenuItem, main.BerufeToolStripMenuItem,
                           main.ZeittabelleToolStripMenuItem, main.AuswertungenToolStripMenuItem, main.KeyTabelleToolStripMenuItem2,
                           main.OptionenToolStripMenuItem, main.SpaltenToolStripMenuItem1, main.SpaltentitelGenerierenToolStripMenuItem}
             item.PerformClick()
